@@ -4,12 +4,11 @@ Partial Public Class Form1
     'Required by the Windows Form Designer
 
     ''' <summary>
-    ''' There is no Handles clause, so this runs only if it is attached to a TreeView's AfterSelect
-    ''' event with AddHandler. Every branch does the same thing: it replaces the whole text of
-    ''' RichTextBox1 with fixed reference text. Nothing is calculated, so the formulas shown are
-    ''' text only.
+    ''' Runs when a topic is chosen in TreeView1 on the HELP tab. Every branch does the same
+    ''' thing: it replaces the whole text of RichTextBox1 with fixed reference text. Nothing is
+    ''' calculated, so the formulas shown are text only.
     ''' </summary>
-    Private Sub TreeView1_AfterSelect(sender As Object, e As TreeViewEventArgs)
+    Private Sub TreeView1_AfterSelect(sender As Object, e As TreeViewEventArgs) Handles TreeView1.AfterSelect
 
 
         ' Topics are matched on the node's Name, not its displayed Text, and the comparison is an
@@ -113,6 +112,179 @@ Partial Public Class Form1
         End If
 
 
+    End Sub
+
+    ''' <summary>
+    ''' True when every box holds a number; otherwise the answer box shows the message instead.
+    ''' </summary>
+    Private Function ValuesValid(answer As TextBox, ParamArray boxes() As TextBox) As Boolean
+        If boxes.All(Function(box) IsNumeric(box.Text)) Then Return True
+        answer.Text = "ENTER VALID VALUES"
+        Return False
+    End Function
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        ' Rural design speeds (IRC: 73-1980), a row a road type: Ruling and Min. for Plain,
+        ' Rolling, Mountainous and Steep terrain.
+        Dim rural(,) As Integer = {{100, 80, 80, 65, 50, 40, 40, 30}, {80, 65, 65, 50, 40, 30, 30, 20}, {65, 50, 50, 40, 30, 25, 25, 20}, {50, 40, 40, 35, 25, 20, 25, 20}}
+        ' Urban design speeds (IRC: 86-1983): Arterial, Sub arterial, Collector and Local Street.
+        Dim urban() As Integer = {80, 60, 50, 30}
+
+        If Me.RadioButton1.Checked Then
+            ' A rural speed needs the type, the terrain and the rainfall.
+            If Me.TYPE_R_COMBO.SelectedIndex < 0 OrElse Me.TERRAIN_R_COMBO.SelectedIndex < 0 OrElse Me.RAINFALL_R_COMBO.SelectedIndex < 0 Then
+                Me.VELCALC_TEXT.Text = "SELECT ALL OPTIONS"
+                Exit Sub
+            End If
+            ' Low rainfall (the 2nd item) takes the Ruling speed, Heavy the Min. speed beside it.
+            Me.VELCALC_TEXT.Text = rural(Me.TYPE_R_COMBO.SelectedIndex, 2 * Me.TERRAIN_R_COMBO.SelectedIndex + 1 - Me.RAINFALL_R_COMBO.SelectedIndex).ToString("0.00")
+        ElseIf Me.TYPE_U_COMBO.SelectedIndex < 0 Then
+            Me.VELCALC_TEXT.Text = "SELECT ALL OPTIONS"
+        Else
+            ' One urban speed a class, whatever the terrain and rainfall.
+            Me.VELCALC_TEXT.Text = urban(Me.TYPE_U_COMBO.SelectedIndex).ToString("0.00")
+        End If
+    End Sub
+
+    Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
+        ' m/s to km/h.
+        If Not ValuesValid(Me.kmph_text, Me.mps_text) Then Exit Sub
+        Me.kmph_text.Text = (CDbl(Me.mps_text.Text) * 3.6).ToString("0.00")
+    End Sub
+
+    Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
+        ' km/h to m/s.
+        If Not ValuesValid(Me.mps_text, Me.kmph_text) Then Exit Sub
+        Me.mps_text.Text = (CDbl(Me.kmph_text.Text) / 3.6).ToString("0.00")
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        If Not ValuesValid(Me.SSD_ANS_TEXT, Me.VEL1_TEXT, Me.REACTION1_TEXT, Me.FRICTION_TEXT, Me.GRADIENT_TEXT) Then Exit Sub
+        Dim f As Double = CDbl(Me.FRICTION_TEXT.Text)
+        Dim n As Double = CDbl(Me.GRADIENT_TEXT.Text)
+
+        ' 1st vehicle: v*t in the reaction time, then v^2/(2g(f + 0.01n)) braking up the grade.
+        Dim v1 As Double = CDbl(Me.VEL1_TEXT.Text)
+        Dim ssd As Double = v1 * CDbl(Me.REACTION1_TEXT.Text) + v1 ^ 2 / (2 * 9.81 * (f + 0.01 * n))
+
+        ' Undivided: the 2nd vehicle comes the other way and meets the opposite grade.
+        If Me.UNDIVIDED_CARRIAGEWAY_BUTTON.Checked Then
+            If Not ValuesValid(Me.SSD_ANS_TEXT, Me.VEL2_TEXT, Me.REACTION2_TEXT) Then Exit Sub
+            Dim v2 As Double = CDbl(Me.VEL2_TEXT.Text)
+            ssd += v2 * CDbl(Me.REACTION2_TEXT.Text) + v2 ^ 2 / (2 * 9.81 * (f - 0.01 * n))
+        End If
+        Me.SSD_ANS_TEXT.Text = ssd.ToString("0.00")
+    End Sub
+
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        ' The zone boxes hold a value only when an OSD is found.
+        Me.MINOSD_TEXT_ANS.Text = ""
+        Me.MAX_OSD_ANS.Text = ""
+        If Not ValuesValid(Me.OSD_ANS_TEXT, Me.VEL1_OSD_TEXT, Me.VEL2_OSD_TEXT, Me.VEL3_OSD_TEXT, Me.REACTION_OSD_TEXT, Me.ACCN_OSD_TEXT, Me.LANESNO_TEXT) Then Exit Sub
+
+        ' Divided highways with four or more lanes need only the SSD.
+        If Me.RadioButton5.Checked AndAlso CDbl(Me.LANESNO_TEXT.Text) >= 4 Then
+            Me.OSD_ANS_TEXT.Text = "NOT NEEDED, SSD IS ENOUGH"
+            Exit Sub
+        End If
+        ' Nobody overtakes a vehicle that is as fast as the overtaking one.
+        Dim v2 As Double = CDbl(Me.VEL2_OSD_TEXT.Text)
+        If CDbl(Me.VEL1_OSD_TEXT.Text) <= v2 Then
+            Me.OSD_ANS_TEXT.Text = "NO OVERTAKING AT THESE VELOCITIES"
+            Exit Sub
+        End If
+
+        ' Spacing s = 0.7*v2 + 6 and overtaking time T = (4s/a)^0.5.
+        Dim s As Double = 0.7 * v2 + 6
+        Dim time As Double = Math.Sqrt(4 * s / CDbl(Me.ACCN_OSD_TEXT.Text))
+        ' d1 = v2*t in the reaction time, d2 = 2s + v2*T while overtaking.
+        Dim osd As Double = v2 * CDbl(Me.REACTION_OSD_TEXT.Text) + 2 * s + v2 * time
+        ' d3 = v3*T of the oncoming vehicle, on undivided roads only.
+        If Me.RadioButton6.Checked Then osd += CDbl(Me.VEL3_OSD_TEXT.Text) * time
+
+        ' The overtaking zone is 3 to 5 times the OSD.
+        Me.OSD_ANS_TEXT.Text = osd.ToString("0.00")
+        Me.MINOSD_TEXT_ANS.Text = (3 * osd).ToString("0.00")
+        Me.MAX_OSD_ANS.Text = (5 * osd).ToString("0.00")
+    End Sub
+
+    Private Sub CALCULATE_E_BUTTON_Click(sender As Object, e As EventArgs) Handles CALCULATE_E_BUTTON.Click
+        Me.TextBox7.Text = ""
+        Me.VEL_E_ANS_TEXT.Text = ""
+        If Not ValuesValid(Me.TextBox6, Me.VELOCITY_E_TEXT, Me.RADIUS_E_TEXT) Then Exit Sub
+        Dim v As Double = CDbl(Me.VELOCITY_E_TEXT.Text) / 3.6
+        Dim gR As Double = 9.81 * CDbl(Me.RADIUS_E_TEXT.Text)
+
+        ' Superelevation for 75% of the design speed with no friction, at most emax = 0.07.
+        Dim elevation As Double = Math.Min((0.75 * v) ^ 2 / gR, 0.07)
+        ' The friction left for the full speed.
+        Dim friction As Double = v ^ 2 / gR - elevation
+        ' Past f = 0.15 the curve is safe only at the allowable speed Va = (0.22*g*R)^0.5.
+        If friction > 0.15 Then
+            friction = 0.15
+            v = Math.Sqrt(0.22 * gR)
+        End If
+        Me.TextBox6.Text = elevation.ToString("0.0000")
+        Me.TextBox7.Text = friction.ToString("0.0000")
+        Me.VEL_E_ANS_TEXT.Text = v.ToString("0.00")
+    End Sub
+
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        Me.TextBox13.Text = ""
+        If Not ValuesValid(Me.TextBox12, Me.VEL_TR_TEXT, Me.RADIUS_TR_TEXT, Me.GRADIENT_TR_TEXT, Me.LANESNO_TR_TEXT, Me.WHEELBASE_TR_TEXT, Me.SUPERELE_TR_TEXT) Then Exit Sub
+        If Me.TERRAIN_TR_COMBO.SelectedIndex < 0 Then
+            Me.TextBox12.Text = "SELECT THE TERRAIN"
+            Exit Sub
+        End If
+        Dim speed As Double = CDbl(Me.VEL_TR_TEXT.Text)
+        Dim radius As Double = CDbl(Me.RADIUS_TR_TEXT.Text)
+        Dim lanes As Double = CDbl(Me.LANESNO_TR_TEXT.Text)
+
+        ' Extra widening: mechanical n*l^2/(2R) plus psychological V/(9.5*R^0.5).
+        Dim extraWidth As Double = lanes * CDbl(Me.WHEELBASE_TR_TEXT.Text) ^ 2 / (2 * radius) + speed / (9.5 * Math.Sqrt(radius))
+        ' Ls1 from the rate of change of centrifugal acceleration C = 80/(75+V), kept within 0.5 and 0.8.
+        Dim c As Double = Math.Min(0.8, Math.Max(0.5, 80 / (75 + speed)))
+        Dim ls1 As Double = 0.0215 * speed ^ 3 / (c * radius)
+        ' Ls2 from the rate of introduction of superelevation, 3.5 m a lane raised about the inner edge.
+        Dim ls2 As Double = (3.5 * lanes + extraWidth) * CDbl(Me.SUPERELE_TR_TEXT.Text) * CDbl(Me.GRADIENT_TR_TEXT.Text)
+        ' Ls3, IRC's empirical formula: 2.7*V^2/R for plain and rolling, V^2/R for hilly and steep terrain.
+        Dim ls3 As Double = If(Me.TERRAIN_TR_COMBO.SelectedIndex < 2, 2.7, 1) * speed ^ 2 / radius
+
+        Me.TextBox12.Text = Math.Max(ls1, Math.Max(ls2, ls3)).ToString("0.00")
+        Me.TextBox13.Text = extraWidth.ToString("0.00")
+    End Sub
+
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        ' Only the box of the chosen sight distance is read.
+        Dim sight As TextBox = If(Me.SSD_BUTTON_SC.Checked, Me.SSD_SC_TEXT, If(Me.ISD__BUTTON_SC.Checked, Me.ISD_SC_TEXT, Me.OSD_SC_TEXT))
+        If Not ValuesValid(Me.LENGTH_SC_ANS_TEXT, Me.DA_SC_TEXT, Me.HEIGHT_SC_TEXT, Me.h_SC_TEXT, sight) Then Exit Sub
+        Dim n As Double = CDbl(Me.DA_SC_TEXT.Text)
+        Dim s As Double = CDbl(sight.Text)
+        Dim eye As Double = CDbl(Me.HEIGHT_SC_TEXT.Text)
+
+        ' SSD sees an object of height h: ((2H)^0.5 + (2h)^0.5)^2; ISD and OSD see one as high as the eye: 8H.
+        Dim k As Double = If(Me.SSD_BUTTON_SC.Checked, (Math.Sqrt(2 * eye) + Math.Sqrt(2 * CDbl(Me.h_SC_TEXT.Text))) ^ 2, 8 * eye)
+        ' L = N*S^2/k when the curve is longer than S, else L = 2S - k/N.
+        Dim length As Double = n * s ^ 2 / k
+        If length <= s Then length = 2 * s - k / n
+        Me.LENGTH_SC_ANS_TEXT.Text = length.ToString("0.00")
+    End Sub
+
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
+        If Not ValuesValid(Me.LENGTH_VC_ANS_TEXT, Me.DA_VC_TEXT, Me.SD_VC_TEXT, Me.DESIGN_VEL_VC_TEXT, Me.C_VC_TEXT) Then Exit Sub
+        Dim n As Double = CDbl(Me.DA_VC_TEXT.Text)
+        Dim length As Double
+
+        If Me.COMF_COND_BUTTON_VC.Checked Then
+            ' Comfort: two equal transitions of Ls = (N*v^3/c)^0.5.
+            length = 2 * Math.Sqrt(n * CDbl(Me.DESIGN_VEL_VC_TEXT.Text) ^ 3 / CDbl(Me.C_VC_TEXT.Text))
+        Else
+            ' Headlight sight distance: L = N*S^2/(1.5 + 0.035*S) when longer than S, else 2S - (1.5 + 0.035*S)/N.
+            Dim s As Double = CDbl(Me.SD_VC_TEXT.Text)
+            length = n * s ^ 2 / (1.5 + 0.035 * s)
+            If length <= s Then length = 2 * s - (1.5 + 0.035 * s) / n
+        End If
+        Me.LENGTH_VC_ANS_TEXT.Text = length.ToString("0.00")
     End Sub
 
     'Form overrides dispose to clean up the component list.
