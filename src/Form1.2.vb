@@ -279,10 +279,11 @@ Partial Public Class Form1
             ' Comfort: two equal transitions of Ls = (N*v^3/c)^0.5.
             length = 2 * Math.Sqrt(n * CDbl(Me.DESIGN_VEL_VC_TEXT.Text) ^ 3 / CDbl(Me.C_VC_TEXT.Text))
         Else
-            ' Headlight sight distance: L = N*S^2/(1.5 + 0.035*S) when longer than S, else 2S - (1.5 + 0.035*S)/N.
+            ' Headlight sight distance, with k = 1.5 + 0.035*S: L = N*S^2/k when longer than S, else 2S - k/N.
             Dim s As Double = CDbl(Me.SD_VC_TEXT.Text)
-            length = n * s ^ 2 / (1.5 + 0.035 * s)
-            If length <= s Then length = 2 * s - (1.5 + 0.035 * s) / n
+            Dim k As Double = 1.5 + 0.035 * s
+            length = n * s ^ 2 / k
+            If length <= s Then length = 2 * s - k / n
         End If
         Me.LENGTH_VC_ANS_TEXT.Text = length.ToString("0.00")
     End Sub
