@@ -1,5 +1,4 @@
 Partial Class Form1
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents CALCULATE_E_BUTTON As Button
     Friend WithEvents RADIUS_E_TEXT As TextBox

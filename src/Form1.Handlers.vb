@@ -1,7 +1,4 @@
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
-
-    'Required by the Windows Form Designer
 
     ''' <summary>
     ''' Runs when a topic is chosen in TreeView1 on the HELP tab. Every branch does the same
